@@ -34,7 +34,8 @@ Public Class Form1Tests
         Dispose()
         Dim program As Process = Process.Start("mono", """" & GetType(Form1).Assembly.Location & """")
         Try
-            Dim click As Process = Process.Start("xdotool", "search --sync --name ""^Calculator II$"" mousemove --window %1 " & x & " " & y & " click 1")
+            ' A click that comes just as the window is mapped can be lost, so xdotool waits a second.
+            Dim click As Process = Process.Start("xdotool", "search --sync --name ""^Calculator II$"" sleep 1 mousemove --window %1 " & x & " " & y & " click 1")
             Assert.True(click.WaitForExit(30000))
             Assert.True(program.WaitForExit(10000))
         Finally
