@@ -1,6 +1,3 @@
-Imports Calculator_II_Chap_07_Case_Study
-Imports Xunit
-
 Public Class Form1Tests
     Implements IDisposable
 
