@@ -77,7 +77,7 @@ Public Class Form1
 
             ' The screen value will be changed as a result of the completed arithmetic op.
             sngOp1 = Calculate(sngOp1, sngOp2, strOperator)
-            txtDisplay.Text = sngOp1
+            txtDisplay.Text = sngOp1.ToString(Globalization.CultureInfo.InvariantCulture)
         End If
 
         ' Store the operator button tag

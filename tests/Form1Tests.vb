@@ -55,6 +55,14 @@ Public Class Form1Tests
         Assert.Equal("4", Press("btnDivide", "btn5", "btnEqual"))
         form.Controls("txtDisplay").Text = "10"
         Assert.Equal("7", Press("btnMinus", "btn3", "btnEqual"))
+        ' A result shown where the decimal separator is a comma is read back whole by the next operator.
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Assert.Equal("1.5", Press("btnClear", "btn1", "btnDivide", "btn2", "btnEqual", "btnPlus", "btn1", "btnEqual"))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>
